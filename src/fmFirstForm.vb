@@ -50,6 +50,7 @@ Public Class fmFirstForm
             read_dataSet.ReadXml(PubClass.CurrentDirectory & "\Walking.xml")
         Catch ex As Exception
             MessageBox.Show("文件配置管理失败，系统加载用户设置时出现问题！", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            myWeight = -1
             Exit Sub
         End Try
 
