@@ -1,7 +1,5 @@
 ' Stand-in for the TeleadMobileAD advertising SDK, which is an outside ad service and is not
 ' rebuilt here. It holds only the members that Walking calls, shows no ads and opens no connection.
-Imports System.Windows.Forms
-
 Namespace TeleadMobileAD
     ''' <summary>
     ''' The ad strip that the forms dock at their bottom. It stays blank.
