@@ -13,7 +13,7 @@ Public Class fmFirstForm
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fmFirstForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ScreenSize As Rectangle
         Dim GetScreenHeight As Int16 '用于设置图片大小自适应屏幕分辨率
 
