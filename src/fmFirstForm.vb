@@ -15,24 +15,21 @@ Public Class fmFirstForm
 
     Private Sub fmFirstForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ScreenSize As Rectangle
-        Dim GetScreenHeight As Int16 '用于设置图片大小自适应屏幕分辨率
 
         ScreenSize = Screen.PrimaryScreen.WorkingArea
         PubClass.ScreenHeight = CShort(ScreenSize.Height)
-        ScreenSize = Screen.PrimaryScreen.WorkingArea
         If ScreenSize.Width = 480 Then
             PubClass.myPI = 2
         End If
-        GetScreenHeight = PubClass.ScreenHeight
         ' The background is matched to the exact working-area height. Any height not listed falls
         ' back to the 294 image.
-        If GetScreenHeight = 294 Then
+        If PubClass.ScreenHeight = 294 Then
             PictureBox1.Image = Media.Images.sbxGqYY9Z()
-        ElseIf GetScreenHeight = 588 Then
+        ElseIf PubClass.ScreenHeight = 588 Then
             PictureBox1.Image = Media.Images.e87hWHYmE()
-        ElseIf GetScreenHeight = 374 Then
+        ElseIf PubClass.ScreenHeight = 374 Then
             PictureBox1.Image = Media.Images.KhYCjBiiX()
-        ElseIf GetScreenHeight = 748 Then
+        ElseIf PubClass.ScreenHeight = 748 Then
             PictureBox1.Image = Media.Images.l2o8dEg72()
         Else
             PictureBox1.Image = Media.Images.sbxGqYY9Z()
